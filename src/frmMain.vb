@@ -280,7 +280,7 @@ Public Class frmMain
         Dim path As String = Me.txtPath.Text
         ' txtPath is never empty here, because cmdStart_Click checks it first. That check is what
         ' makes Chars(Length - 1) valid.
-        If Not path.Chars(path.Length - 1) = "\" Then path += "\"
+        If Not path.Chars(path.Length - 1) = IO.Path.DirectorySeparatorChar Then path += IO.Path.DirectorySeparatorChar
         ' The extension is the enum name in lower case, for example "jpg".
         path += txtPrefix.Text + NumStr + "." + Type.ToString.ToLower
         Select Case Type
