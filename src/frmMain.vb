@@ -182,7 +182,7 @@ Public Class frmMain
                 ' Frame count after padding. For example, a 100x70 image with 32x32 frames pads to
                 ' 128x96, which gives 4 × 3 = 12 frames. This Maximum matches the last value of
                 ' file in the loops below.
-                barMain.Maximum = CInt(picsize.Width \ Me.nudWidth2.Value * (picsize.Height \ nudHeight2.Value))
+                barMain.Maximum = CInt((picsize.Width \ Me.nudWidth2.Value) * (picsize.Height \ nudHeight2.Value))
                 If Me.optColumns.Checked Then   'Из столбцов
                     ' x takes the values 0, 32, 64, 96 for a 128 px width with 32 px frames. The
                     ' last step starts exactly one frame before the padded edge, so Clone never

@@ -61,8 +61,15 @@ Friend Module Ui
         Raise(target, "OnDragDrop", New DragEventArgs(data, 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
     End Sub
 
+    ''' <summary>Where the tests' pictures and frames go; the last run's are wiped at the first use.</summary>
+    Private ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "alnotix-tests")
+
+    Sub New()
+        If Directory.Exists(Root) Then Directory.Delete(Root, True)
+    End Sub
+
     Function NewFolder() As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "alnotix-" + Guid.NewGuid().ToString("N"))
+        Dim folder As String = Path.Combine(Root, Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(folder)
         Return folder
     End Function
