@@ -487,7 +487,7 @@ Public Class frmMain
     End Sub
 
     Private Sub lblDropHere_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblDropHere.Click
-
+        cmdBrowseForFile_Click(sender, e)
     End Sub
 #End Region
 

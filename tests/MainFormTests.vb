@@ -28,4 +28,15 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ClickOnTheDropAreaOpensThePictureChooser()
+        Dim picture As String = Ui.Picture(NewFolder(), "pic.png", 20, 20)
+        Using main As frmMain = OpenMain()
+            Drop(main.txtFile, picture)
+            Dim chooser As List(Of Form) = Answering(Answer(DialogResult.Cancel), Sub() Raise(main.lblDropHere, "OnClick", EventArgs.Empty))
+            Assert.Single(chooser)
+            Assert.Equal(picture, main.txtFile.Text)
+        End Using
+    End Sub
+
 End Class
