@@ -3,19 +3,6 @@ Imports Xunit
 
 Public Class CutTests
 
-    ''' <summary>Hands picture to the main form, sets it up with setup and cuts; returns the folder of frames.</summary>
-    Private Function Cut(ByVal picture As String, ByVal setup As Action(Of frmMain)) As String
-        Dim folder As String = NewFolder()
-        Using main As frmMain = OpenMain()
-            Drop(main.txtFile, picture)
-            main.txtPath.Text = folder
-            main.txtPrefix.Text = "p_"
-            setup(main)
-            Answering(Answer(DialogResult.OK), Sub() main.cmdStart.PerformClick())
-        End Using
-        Return folder
-    End Function
-
     <Fact>
     Public Sub CutsByFrameSizeIntoPaddedFramesInTheChosenOrder()
         Dim picture As String = Ui.Picture(NewFolder(), "pic.png", 100, 70)
@@ -80,6 +67,55 @@ Public Class CutTests
                 Assert.Equal(formats(index).Guid, img.RawFormat.Guid)
             End Using
         Next
+    End Sub
+
+    <Fact>
+    Public Sub EachCheckBeforeCuttingStopsWithItsMessageAndWritesNothing()
+        Assert.Equal("Не выбрано файла", Stopped(Sub(main, picture, folder) main.txtFile.Text = ""))
+        Assert.Equal("Файл больше не существует", Stopped(Sub(main, picture, folder) File.Delete(picture)))
+        Assert.Equal("А сохранять куда?", Stopped(Sub(main, picture, folder) main.txtPath.Text = ""))
+        Assert.StartsWith("Папки для сохранения нет", Stopped(Sub(main, picture, folder) Directory.Delete(folder)))
+        ' The spinners' maxima follow the picture, so only a picture that shrank on disk meets these.
+        Assert.StartsWith("В картинке нет стольки пикселей", Stopped(
+            Sub(main, picture, folder)
+                main.nudWidth.Value = 40
+                Ui.Picture(Path.GetDirectoryName(picture), "pic.png", 20, 20)
+            End Sub))
+        Assert.StartsWith("В картинке нет стольки пикселей", Stopped(
+            Sub(main, picture, folder)
+                main.optFrameSize.Checked = True
+                main.nudWidth2.Value = 40
+                Ui.Picture(Path.GetDirectoryName(picture), "pic.png", 20, 20)
+            End Sub))
+    End Sub
+
+    ''' <summary>
+    ''' Hands a 40x40 picture and a folder to the main form, then setup, then clicks "Начать"; checks
+    ''' that nothing was written and returns the one message that stopped it.
+    ''' </summary>
+    Private Function Stopped(ByVal setup As Action(Of frmMain, String, String)) As String
+        Dim picture As String = Ui.Picture(NewFolder(), "pic.png", 40, 40)
+        Dim folder As String = NewFolder()
+        Using main As frmMain = OpenMain()
+            Drop(main.txtFile, picture)
+            main.txtPath.Text = folder
+            setup(main, picture, folder)
+            Dim boxes As List(Of Form) = Answering(Answer(DialogResult.OK), Sub() main.cmdStart.PerformClick())
+            Assert.True(Not Directory.Exists(folder) OrElse Names(folder).Length = 0)
+            Return Message(Assert.Single(boxes))
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub SmallFramesAskFirstNoWritesNothingYesCuts()
+        Dim picture As String = Ui.Picture(NewFolder(), "pic.png", 20, 20)
+        Dim small As Action(Of frmMain) =
+            Sub(main)
+                main.optFrameSize.Checked = True
+                main.nudWidth2.Value = 5
+            End Sub
+        Assert.Empty(Names(Cut(picture, small, DialogResult.No)))
+        Assert.Equal(4, Names(Cut(picture, small, DialogResult.Yes)).Length)
     End Sub
 
 End Class

@@ -99,4 +99,23 @@ Friend Module Ui
         Return Directory.GetFiles(folder).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n).ToArray()
     End Function
 
+    ''' <summary>
+    ''' Hands picture to a new main form, with folder and prefix "p_", sets it up with setup, clicks
+    ''' "Начать" answering each box with answer, and hands the form to check; returns the folder.
+    ''' </summary>
+    Function Cut(ByVal picture As String, ByVal setup As Action(Of frmMain),
+                 Optional ByVal answer As DialogResult = DialogResult.OK,
+                 Optional ByVal check As Action(Of frmMain) = Nothing) As String
+        Dim folder As String = NewFolder()
+        Using main As frmMain = OpenMain()
+            Drop(main.txtFile, picture)
+            main.txtPath.Text = folder
+            main.txtPrefix.Text = "p_"
+            setup(main)
+            Answering(Ui.Answer(answer), Sub() main.cmdStart.PerformClick())
+            If check IsNot Nothing Then check(main)
+        End Using
+        Return folder
+    End Function
+
 End Module
