@@ -14,15 +14,7 @@ Public Class CutTests
                     main.nudWidth2.Value = 32
                     main.nudHeight2.Value = 32
                 End Sub)
-            Dim frames As String() = Names(folder)
-            Assert.Equal(Enumerable.Range(1, 12).Select(Function(n) "p_" + n.ToString("00") + ".bmp"), frames)
-            For Each frame As String In frames
-                Using bmp As New Bitmap(Path.Combine(folder, frame))
-                    Assert.Equal(New Size(32, 32), bmp.Size)
-                End Using
-            Next
-            Dim second As Color = Pixel(Path.Combine(folder, "p_02.bmp"), 0, 0)
-            Assert.Equal(If(columns, Color.FromArgb(0, 32, 0), Color.FromArgb(32, 0, 0)).ToArgb(), second.ToArgb())
+            AssertFrames(folder, 12, New Size(32, 32), columns)
             Dim last As String = Path.Combine(folder, "p_12.bmp")
             Assert.Equal(Color.FromArgb(99, 69, 0).ToArgb(), Pixel(last, 3, 5).ToArgb())
             Assert.Equal(Color.White.ToArgb(), Pixel(last, 4, 5).ToArgb())
@@ -40,16 +32,24 @@ Public Class CutTests
                     main.nudWidth.Value = 5
                     main.nudHeight.Value = 2
                 End Sub)
-            Dim frames As String() = Names(folder)
-            Assert.Equal(Enumerable.Range(1, 10).Select(Function(n) "p_" + n.ToString("00") + ".bmp"), frames)
-            For Each frame As String In frames
-                Using bmp As New Bitmap(Path.Combine(folder, frame))
-                    Assert.Equal(New Size(10, 10), bmp.Size)
-                End Using
-            Next
-            Dim second As Color = Pixel(Path.Combine(folder, "p_02.bmp"), 0, 0)
-            Assert.Equal(If(columns, Color.FromArgb(0, 10, 0), Color.FromArgb(10, 0, 0)).ToArgb(), second.ToArgb())
+            AssertFrames(folder, 10, New Size(10, 10), columns)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Checks that folder holds p_01.bmp ... p_count.bmp, each of size, and that frame 2 starts one
+    ''' frame below frame 1 when numbered by columns, one frame to its right when by rows.
+    ''' </summary>
+    Private Sub AssertFrames(ByVal folder As String, ByVal count As Integer, ByVal size As Size, ByVal columns As Boolean)
+        Dim frames As String() = Names(folder)
+        Assert.Equal(Enumerable.Range(1, count).Select(Function(n) "p_" + n.ToString("00") + ".bmp"), frames)
+        For Each frame As String In frames
+            Using bmp As New Bitmap(Path.Combine(folder, frame))
+                Assert.Equal(size, bmp.Size)
+            End Using
+        Next
+        Dim second As Color = Pixel(Path.Combine(folder, "p_02.bmp"), 0, 0)
+        Assert.Equal(If(columns, Color.FromArgb(0, size.Height, 0), Color.FromArgb(size.Width, 0, 0)).ToArgb(), second.ToArgb())
     End Sub
 
     <Fact>
