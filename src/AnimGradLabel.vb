@@ -150,6 +150,7 @@ Public Class AnimGradLabel
         End If
 
         'string position, calcs and interpolation
+        grfx.Dispose()
         grfx = Me.CreateGraphics()
         grfx.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         Dim strtext As String = _text
@@ -173,6 +174,7 @@ Public Class AnimGradLabel
         ' that span.
         Dim lgbrush As LinearGradientBrush = New LinearGradientBrush(dp, New PointF(currentGradientShift, 50), _first, _second)
         grfx.DrawString(strtext, Me.Font, lgbrush, dp)
+        lgbrush.Dispose()
         currentGradientShift += gradiantStep
         ' Both limits are tested by equality, so the start value and the steps must land exactly
         ' on 500 and -500 or the shift never turns back.
