@@ -42,11 +42,14 @@ Public Class frmMain
         If OpenFile.ShowDialog() <> DialogResult.Cancel Then
             ExtractFileInfo(OpenFile.FileName)
             ' The preview gets its own clone, so it stays usable after Using disposes the loaded
-            ' bitmap.
-            Using bmp As New Bitmap(txtFile.Text)
-                picPreview.BackgroundImage = Nothing
-                picPreview.BackgroundImage = bmp.Clone
-            End Using
+            ' bitmap. A one-pixel picture leaves txtFile as it was, possibly empty.
+            If IO.File.Exists(txtFile.Text) Then
+                Using bmp As New Bitmap(txtFile.Text)
+                    If picPreview.BackgroundImage IsNot Nothing Then picPreview.BackgroundImage.Dispose()
+                    picPreview.BackgroundImage = Nothing
+                    picPreview.BackgroundImage = bmp.Clone
+                End Using
+            End If
         End If
     End Sub
 
@@ -456,6 +459,7 @@ Public Class frmMain
         If IO.File.Exists(txtFile.Text) AndAlso Not picPreview.Visible Then
             picPreview.Visible = True
             Using bmp As New Bitmap(txtFile.Text)
+                If picPreview.BackgroundImage IsNot Nothing Then picPreview.BackgroundImage.Dispose()
                 picPreview.BackgroundImage = Nothing
                 picPreview.BackgroundImage = bmp.Clone
             End Using

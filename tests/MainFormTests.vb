@@ -32,14 +32,32 @@ Public Class MainFormTests
 
     <Fact>
     Public Sub ClickOnTheDropAreaOpensThePictureChooser()
-        Dim picture As String = Ui.Picture(NewFolder(), "pic.png", 20, 20)
+        Dim folder As String = NewFolder()
+        Dim pixel As String = Ui.Picture(folder, "pixel.png", 1, 1)
+        Dim picture As String = Ui.Picture(folder, "pic.png", 20, 20)
         Using main As frmMain = OpenMain()
-            Drop(main.txtFile, picture)
-            Dim chooser As List(Of Form) = Answering(Answer(DialogResult.Cancel), Sub() Raise(main.lblDropHere, "OnClick", EventArgs.Empty))
-            Assert.Single(chooser)
+            ' A one-pixel picture chosen before any other is refused with a message and leaves no file.
+            Dim boxes As List(Of Form) = Answering(Choose(pixel), Sub() Raise(main.lblDropHere, "OnClick", EventArgs.Empty))
+            Assert.Equal(2, boxes.Count)
+            Assert.StartsWith("А какой смысл", Message(boxes(1)))
+            Assert.Equal("", main.txtFile.Text)
+            Assert.Single(Answering(Choose(picture), Sub() Raise(main.lblDropHere, "OnClick", EventArgs.Empty)))
             Assert.Equal(picture, main.txtFile.Text)
+            Assert.Equal(New Size(20, 20), main.picPreview.BackgroundImage.Size)
         End Using
     End Sub
+
+    ''' <summary>Types file into the picture chooser and opens it; answers any other box with OK.</summary>
+    Private Function Choose(ByVal file As String) As Action(Of Form)
+        Return Sub(f)
+                   If f.Text <> "Файл на разрезание" Then
+                       f.DialogResult = DialogResult.OK
+                       Return
+                   End If
+                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text = "").Text = file
+                   f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+               End Sub
+    End Function
 
     <Fact>
     Public Sub TakesADroppedPictureAndRefusesOthers()
