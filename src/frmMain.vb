@@ -101,28 +101,33 @@ Public Class frmMain
             ElseIf Not IO.Directory.Exists(txtPath.Text) Then
                 MsgBox("Папки для сохранения нет. Куда это она подевалась?", _
                 MsgBoxStyle.Critical, ErrorTitle)
+                b.Dispose()
                 Exit Sub
 
-            ElseIf New Bitmap(txtFile.Text).Width < nudWidth.Value Or _
-                    New Bitmap(txtFile.Text).Height < nudHeight.Value Then
+            ElseIf b.Width < nudWidth.Value Or _
+                    b.Height < nudHeight.Value Then
                 MsgBox("В картинке нет стольки пикселей (по горизонтали или вертикали)" + _
                     " и ее на такое число частей не порубать!", MsgBoxStyle.Critical, ErrorTitle)
+                b.Dispose()
                 Exit Sub
             ElseIf Not optFramesNum.Checked Then
                 'тут еще одна проверка: а влазит ли вообще одна такая фигня в картинку
-                If New Bitmap(txtFile.Text).Width < nudWidth2.Value Or _
-                    New Bitmap(txtFile.Text).Height < nudHeight2.Value Then
+                If b.Width < nudWidth2.Value Or _
+                    b.Height < nudHeight2.Value Then
                     MsgBox("В картинке нет стольки пикселей (по горизонтали или вертикали)" + _
                         " и ее на такое число частей не порубать!", _
                         MsgBoxStyle.Critical, ErrorTitle)
+                    b.Dispose()
                     Exit Sub
                 End If
             End If
+            b.Dispose()
 
             'Собственно, процесс
             EnableOrNotEnable(False)
             Me.Cursor = Cursors.AppStarting
             Dim file As Integer = 1             'номер файла
+            Failed = 0
             If optFramesNum.Checked Then    'Указали количество кадров
                 ' The Decimal product is converted to Integer for the progress bar. At most 512 ×
                 ' 512 frames are possible.
@@ -173,6 +178,7 @@ Public Class frmMain
                 ' padding is needed, a plain copy is used.
                 Dim bmp As New Bitmap(picsize.Width, picsize.Height)
                 If p_bitmap.Size = picsize Then
+                    bmp.Dispose()
                     bmp = New Bitmap(p_bitmap)
                 Else
                     Dim g As Graphics = Graphics.FromImage(bmp)
@@ -210,17 +216,25 @@ Public Class frmMain
                         Next
                     Next
                 End If
+                bmp.Dispose()
             End If
             EnableOrNotEnable(True)
             Me.Cursor = Cursors.Default
             barMain.Value = 0
-            MsgBox("Операция завершена")
+            If Failed = 0 Then
+                MsgBox("Операция завершена")
+            Else
+                MsgBox("Не сохранено кадров: " + Failed.ToString + vbCrLf + LastError, MsgBoxStyle.Critical, ErrorTitle)
+            End If
         End If
     End Sub
+    'Сколько кадров не сохранилось при последнем разрезании и последняя ошибка
+    Private Failed As Integer
+    Private LastError As String
     ''' <summary>
-    ''' Cuts a nudWidth2 x nudHeight2 block at (StartX, StartY) from the padded bitmap. Errors only
-    ''' go to Debug output, and the caller still advances file, so a failed frame leaves a gap in
-    ''' the numbering.
+    ''' Cuts a nudWidth2 x nudHeight2 block at (StartX, StartY) from the padded bitmap. Errors are
+    ''' counted in Failed for the message at the end, and the caller still advances file, so a
+    ''' failed frame leaves a gap in the numbering.
     ''' </summary>
     Private Sub CreateAndSave(ByVal StartX As Integer, _
                                 ByVal StartY As Integer, _
@@ -234,11 +248,14 @@ Public Class frmMain
         Try
             System.Windows.Forms.Application.DoEvents()
             Dim SourceRect As New Rectangle(StartX, StartY, nudWidth2.Value, nudHeight2.Value)
-            SaveBitmap(Img.Clone(SourceRect, Drawing.Imaging.PixelFormat.DontCare), _
-                    cmbExt.SelectedIndex, cur)
+            Using frame As Bitmap = Img.Clone(SourceRect, Drawing.Imaging.PixelFormat.DontCare)
+                SaveBitmap(frame, cmbExt.SelectedIndex, cur)
+            End Using
 
         Catch ex As Exception
             Debug.WriteLine("Во время обработки произошла ошибка:" + vbCrLf + ex.Message)
+            Failed += 1
+            LastError = ex.Message
         End Try
     End Sub
     ''' <summary>
@@ -256,11 +273,14 @@ Public Class frmMain
             System.Windows.Forms.Application.DoEvents()
             Dim SourceRect As New Rectangle(CInt(x * fsize.Width), CInt(y * fsize.Height), fsize.Width, _
             fsize.Height)
-            SaveBitmap(p_bitmap.Clone(SourceRect, Drawing.Imaging.PixelFormat.DontCare), _
-                        cmbExt.SelectedIndex, cur)
+            Using frame As Bitmap = p_bitmap.Clone(SourceRect, Drawing.Imaging.PixelFormat.DontCare)
+                SaveBitmap(frame, cmbExt.SelectedIndex, cur)
+            End Using
 
         Catch ex As Exception
             Debug.WriteLine("Во время обработки произошла ошибка:" + vbCrLf + ex.Message)
+            Failed += 1
+            LastError = ex.Message
         End Try
         p_bitmap.Dispose()
     End Sub

@@ -53,6 +53,29 @@ Public Class CutTests
     End Sub
 
     <Fact>
+    Public Sub AFrameThatCannotBeSavedIsReportedAndTheRestAreSaved()
+        Dim picture As String = Ui.Picture(NewFolder(), "pic.png", 40, 40)
+        For Each bySize As Boolean In {False, True}
+            Dim folder As String = NewFolder()
+            Dim blocker As String = Directory.CreateDirectory(Path.Combine(folder, "p_01.bmp")).FullName
+            Using main As frmMain = OpenMain()
+                Drop(main.txtFile, picture)
+                main.txtPath.Text = folder
+                main.txtPrefix.Text = "p_"
+                main.optFrameSize.Checked = bySize
+                main.nudWidth2.Value = 10
+                main.nudHeight2.Value = 10
+                Dim boxes As List(Of Form) = Answering(Answer(DialogResult.OK), Sub() main.cmdStart.PerformClick())
+                Assert.StartsWith("Не сохранено кадров: 1", Message(Assert.Single(boxes)))
+                Assert.Equal(If(bySize, 15, 9), Names(folder).Length)
+                Directory.Delete(blocker)
+                boxes = Answering(Answer(DialogResult.OK), Sub() main.cmdStart.PerformClick())
+                Assert.Equal("Операция завершена", Message(Assert.Single(boxes)))
+            End Using
+        Next
+    End Sub
+
+    <Fact>
     Public Sub SavesInTheChosenFormat()
         Dim picture As String = Ui.Picture(NewFolder(), "pic.png", 20, 20)
         Dim formats As Imaging.ImageFormat() = {Imaging.ImageFormat.Bmp, Imaging.ImageFormat.Jpeg, Imaging.ImageFormat.Png, Imaging.ImageFormat.Gif}
