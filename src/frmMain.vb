@@ -293,7 +293,7 @@ Public Class frmMain
                             ByVal number As Integer)
         System.Windows.Forms.Application.DoEvents()
         'оптимальные точки (на 32 кадра) 0.88,1.05,1.75 сек. (в сумме 3,68)
-        Dim FramesNum As Integer = (nudWidth.Value * nudHeight.Value)
+        Dim FramesNum As Integer = barMain.Maximum     'всего кадров в обоих режимах
         Dim NumStr As String = number
         Dim signs As Integer = FramesNum.ToString.Length
         'дополняем номер нулями слева
@@ -503,7 +503,7 @@ Public Class frmMain
         txtPrefix.Text = txtPrefix.Text. _
             Replace("\", "").Replace("/", "").Replace("*", ""). _
             Replace("|", "").Replace(":", "").Replace("?", ""). _
-            Replace("""", "")
+            Replace("""", "").Replace("<", "").Replace(">", "")
     End Sub
 
     Private Sub chkCustom_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkCustom.CheckedChanged
