@@ -154,7 +154,7 @@ Public Class AnimGradLabel
         grfx = Me.CreateGraphics()
         grfx.SmoothingMode = Drawing2D.SmoothingMode.AntiAlias
         Dim strtext As String = _text
-        Dim textSize = New SizeF(grfx.MeasureString(strtext, Me.Font))
+        Dim textSize As SizeF = grfx.MeasureString(strtext, Me.Font)
         Dim dp As PointF
         If _align = align.Center Then
             ' Example: a client width of 317 and a text width of 117 give x = 100.

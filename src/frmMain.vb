@@ -271,7 +271,7 @@ Public Class frmMain
 
         Try
             System.Windows.Forms.Application.DoEvents()
-            Dim SourceRect As New Rectangle(CInt(x * fsize.Width), CInt(y * fsize.Height), fsize.Width, _
+            Dim SourceRect As New Rectangle(x * fsize.Width, y * fsize.Height, fsize.Width, _
             fsize.Height)
             Using frame As Bitmap = p_bitmap.Clone(SourceRect, Drawing.Imaging.PixelFormat.DontCare)
                 SaveBitmap(frame, cmbExt.SelectedIndex, cur)
