@@ -41,15 +41,8 @@ Public Class frmMain
         OpenFile.Filter = Filter
         If OpenFile.ShowDialog() <> DialogResult.Cancel Then
             ExtractFileInfo(OpenFile.FileName)
-            ' The preview gets its own clone, so it stays usable after Using disposes the loaded
-            ' bitmap. A one-pixel picture leaves txtFile as it was, possibly empty.
-            If IO.File.Exists(txtFile.Text) Then
-                Using bmp As New Bitmap(txtFile.Text)
-                    If picPreview.BackgroundImage IsNot Nothing Then picPreview.BackgroundImage.Dispose()
-                    picPreview.BackgroundImage = Nothing
-                    picPreview.BackgroundImage = bmp.Clone
-                End Using
-            End If
+            ' A one-pixel picture leaves txtFile as it was, possibly empty.
+            If IO.File.Exists(txtFile.Text) Then LoadPreview()
         End If
     End Sub
 
@@ -478,12 +471,19 @@ Public Class frmMain
         ' not on every mouse move.
         If IO.File.Exists(txtFile.Text) AndAlso Not picPreview.Visible Then
             picPreview.Visible = True
-            Using bmp As New Bitmap(txtFile.Text)
-                If picPreview.BackgroundImage IsNot Nothing Then picPreview.BackgroundImage.Dispose()
-                picPreview.BackgroundImage = Nothing
-                picPreview.BackgroundImage = bmp.Clone
-            End Using
+            LoadPreview()
         End If
+    End Sub
+
+    'Показывает в picPreview картинку из txtFile
+    Private Sub LoadPreview()
+        ' The preview gets its own clone, so it stays usable after Using disposes the loaded
+        ' bitmap. The previous preview is disposed first.
+        Using bmp As New Bitmap(txtFile.Text)
+            If picPreview.BackgroundImage IsNot Nothing Then picPreview.BackgroundImage.Dispose()
+            picPreview.BackgroundImage = Nothing
+            picPreview.BackgroundImage = bmp.Clone
+        End Using
     End Sub
 
     Private Sub optFramesNum_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles optFramesNum.CheckedChanged
